@@ -1,6 +1,6 @@
 Public Class Form1
     Public stopWatch As Stopwatch
-    Private p_Random As Random
+    Private randomGenerator As Random
     ''' <summary>
     ''' Starting at 3 keeps the block still until an arrow key is pressed.
     ''' </summary>
@@ -17,8 +17,8 @@ Public Class Form1
         ' tick.
         stopWatch.Start()
 
-        'Initialize our p_Random number generator.
-        p_Random = New Random()
+        'Initialize our random number generator.
+        randomGenerator = New Random()
 
     End Sub
 
@@ -217,8 +217,8 @@ Public Class Form1
     ''' Only Left and Top change when a row respawns; each bar keeps its designer height.
     ''' </summary>
     Public Sub MakeFirstRow()
-        'Initialize our p_Random number generator.
-        p_Random = New Random()
+        'Initialize our random number generator.
+        randomGenerator = New Random()
         ' A 12 px wide bar placed at X 968 ends at 980, inside the 990 px client width.
         PictureBox1.Left = 968
         PictureBox1.Top = Random(30, 60)
@@ -230,8 +230,8 @@ Public Class Form1
         PictureBox3.Top = PictureBox2.Top + PictureBox2.Height + (Random(24, 54))
     End Sub
     Public Sub MakeSecondRow()
-        'Initialize our p_Random number generator.
-        p_Random = New Random()
+        'Initialize our random number generator.
+        randomGenerator = New Random()
         PictureBox4.Left = 968
         PictureBox4.Top = Random(79)
         PictureBox5.Left = 968
@@ -240,8 +240,8 @@ Public Class Form1
         PictureBox6.Top = PictureBox5.Top + PictureBox5.Height + (Random(30, 70))
     End Sub
     Public Sub MakeThirdRow()
-        'Initialize our p_Random number generator.
-        p_Random = New Random()
+        'Initialize our random number generator.
+        randomGenerator = New Random()
         PictureBox7.Left = 968
         PictureBox7.Top = Random(50)
         PictureBox8.Left = 968
@@ -250,8 +250,8 @@ Public Class Form1
         PictureBox9.Top = PictureBox8.Top + PictureBox8.Height + (Random(30, 35))
     End Sub
     Public Sub MakeFourthRow()
-        'Initialize our p_Random number generator.
-        p_Random = New Random()
+        'Initialize our random number generator.
+        randomGenerator = New Random()
         PictureBox10.Left = 968
         ' Random(23, 24) always returns 23, so this bar's Top never varies.
         PictureBox10.Top = Random(23, 24)
@@ -261,8 +261,8 @@ Public Class Form1
         PictureBox12.Top = PictureBox11.Top + PictureBox11.Height + (Random(100, 200))
     End Sub
     Public Sub MakeFifthRow()
-        'Initialize our p_Random number generator.
-        p_Random = New Random()
+        'Initialize our random number generator.
+        randomGenerator = New Random()
         PictureBox13.Left = 968
         PictureBox13.Top = Random(100, 102)
         PictureBox14.Left = 968
@@ -271,16 +271,16 @@ Public Class Form1
         PictureBox15.Top = PictureBox14.Top + PictureBox14.Height + (Random(24, 70))
     End Sub
     Public Sub MakeSixthRow()
-        'Initialize our p_Random number generator.
-        p_Random = New Random()
+        'Initialize our random number generator.
+        randomGenerator = New Random()
         PictureBox16.Left = 968
         PictureBox16.Top = Random(54)
         PictureBox17.Left = 968
         PictureBox17.Top = PictureBox16.Top + PictureBox16.Height + (Random(30, 60))
     End Sub
     Public Sub MakeSeventhRow()
-        'Initialize our p_Random number generator.
-        p_Random = New Random()
+        'Initialize our random number generator.
+        randomGenerator = New Random()
         PictureBox18.Left = 968
         PictureBox18.Top = Random(100)
         PictureBox19.Left = 968
@@ -309,6 +309,6 @@ Public Class Form1
     Public Function Random(ByVal min As Integer, ByVal max As Integer)
         ' Next excludes max, so results run from min to max - 1; Random(100, 102) gives only 100
         ' or 101.
-        Return p_Random.Next(min, max)
+        Return randomGenerator.Next(min, max)
     End Function
 End Class
